@@ -357,10 +357,9 @@ Partial Public Class Form1
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         For i As Integer = 0 To 15
-            ' Every slot is checked, then the disabled ones are hidden so that only slots with
-            ' sensors stay visible.
+            ' Every slot is checked, and only the enabled ones, the slots with sensors, are shown.
             checkplot(i).Checked = True
-            If checkplot(i).Enabled = False Then checkplot(i).Visible = False
+            checkplot(i).Visible = checkplot(i).Enabled
         Next
 
         frmPlot.Show()
