@@ -307,7 +307,7 @@ Partial Public Class Form1
             Catch ex As Exception
                 ' The message box blocks the Invoke, so polling stays paused until it is
                 ' dismissed, and then waits 2000 ms more.
-                If Me.InvokeRequired Then
+                If Me.InvokeRequired AndAlso Me.IsHandleCreated Then
                     Me.Invoke(Sub()
                                   MsgBox(ex.Message)
                               End Sub)

@@ -127,6 +127,10 @@ Public Class Form1Tests
 
         main.Close()
 
+        ' Closed right after a reading, the join gives up while the thread sleeps; the runtime
+        ' aborts it at exit, and its Catch must then not Invoke on the closed form.
+        Assert.True(poll.IsAlive)
+        poll.Abort()
         WaitFor(Function() Not poll.IsAlive)
         Assert.Null(Field(main, "monitor"))
     End Sub
