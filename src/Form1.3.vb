@@ -217,6 +217,9 @@ Partial Public Class Form1
                     ' Invoke is synchronous. The worker waits until the UI has drawn this reading,
                     ' and only then sleeps.
                     Me.Invoke(Sub()
+                                  ' A reading that waited here while Form1_FormClosing ran finds
+                                  ' the monitor closed, so it is dropped.
+                                  If Not running Then Return
                                   For i As Integer = 0 To _status.Count - 1
                                       ' Only 16 control slots exist in each array, so readings
                                       ' past index 15 are dropped.

@@ -44,7 +44,7 @@ Public Class frmPlot
         area.AxisX.MajorGrid.LineWidth = 1
         area.AxisX.LabelStyle.Format = "0.0"
         ' Use the fixed 5-minute window
-        area.AxisX.IsReversed = True
+        area.AxisX.IsReversed = False
         area.AxisX.Minimum = 0
         area.AxisX.Maximum = 5
 

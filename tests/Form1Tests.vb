@@ -134,4 +134,20 @@ Public Class Form1Tests
         WaitFor(Function() Not poll.IsAlive)
         Assert.Null(Field(main, "monitor"))
     End Sub
+
+    <Fact>
+    Public Sub ClosingWhileAReadingWaitsForTheWindowDropsIt()
+        main = StartForm1()
+        Dim poll As Threading.Thread = CType(Field(main, "_pollThread"), Threading.Thread)
+        ' Nothing is pumped for 1.5 s, so the next reading waits in Invoke when the close begins.
+        Threading.Thread.Sleep(1500)
+
+        main.Close()
+        Dim closed As Date = Date.Now
+        WaitFor(Function() Not poll.IsAlive)
+
+        ' Dropped, the reading lets the loop end after its 1000 ms sleep; had it met the closed
+        ' monitor, the Catch would have slept 2000 ms.
+        Assert.InRange((Date.Now - closed).TotalMilliseconds, 0, 1500)
+    End Sub
 End Class

@@ -47,6 +47,8 @@ Public Class frmPlotTests
             other.AddData("A", 60)
             Dim area As ChartArea = other.Chart1.ChartAreas("Default")
             Assert.Equal({39.0, 61.0}, {area.AxisY.Minimum, area.AxisY.Maximum})
+            ' Time runs left to right, so the newest reading is at the right.
+            Assert.False(area.AxisX.IsReversed)
 
             ' Six minutes on, the first two readings are older than five minutes.
             Dim startTime As Reflection.FieldInfo = GetType(frmPlot).GetField("startTime", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
