@@ -130,7 +130,7 @@ Partial Public Class Form1
         BiosRelease.Text = _sysinfo.BIOS.ReleaseDate
         Bioscaption.Text = _sysinfo.BIOS.Caption
 
-        cpuname.Text = _sysinfo.processor.Name.ToString
+        cpuname.Text = _sysinfo.processor.Name
         ' With 8 cores and 16 logical processors this reads "#8 Core (Logic(16+))".
         cpucore.Text = "#" & _sysinfo.processor.NumberOfCores & " Core (Logic(" & _sysinfo.processor.NumberOfLogicalProcessors & "+))"
         cpuvendor.Text = NormalizeCpuVendor(_sysinfo.processor.Vendor)
@@ -227,13 +227,12 @@ Partial Public Class Form1
 
                                       Dim _sensor As TemperatureInfo = _status.Item(i)
                                       Dim _name As String = _sensor.Name
-                                      Dim _skip As Boolean = True
 
                                       ' Select Case on a True value runs the first Case whose
                                       ' expression is True. "CPU Core #3" becomes "Core #3" and
                                       ' "CPU Package" becomes "Package"; any other sensor name
                                       ' stays as it is.
-                                      Select Case _skip
+                                      Select Case True
                                           Case _name.StartsWith("CPU Core #")
                                               _name = _name.Replace("CPU Core #", "Core #")
                                           Case _name = "CPU Package"
@@ -278,7 +277,6 @@ Partial Public Class Form1
                                       maxLabels(i).Visible = True
                                       progress(i).Visible = True
                                       Dim _curTemp = _sensor.Current
-                                      Dim _curMinTemp = _sensor.Min
                                       Dim _curMaxTemp = _sensor.Max
                                       Dim _activeRPM As Integer = CalcFanSpeed(_curTemp, 1000, 4000)
                                       Dim _minRPM As Integer = 800

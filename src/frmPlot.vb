@@ -122,7 +122,7 @@ Public Class frmPlot
             Dim s As DataVisualization.Charting.Series = seriesDict(coreName)
 
             ' Add new data point
-            s.Points.AddXY(timeInMinutes, CDbl(value))
+            s.Points.AddXY(timeInMinutes, value)
 
             ' Implement data eviction: remove points older than 5 minutes
             While s.Points.Count > 0 AndAlso (timeInMinutes - s.Points(0).XValue > 5)
